@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Windows.Forms
 Imports Xunit
 
 Public Class ShezhiTests
@@ -13,5 +14,32 @@ Public Class ShezhiTests
                 If Not program.HasExited Then program.Kill()
             End Try
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub ButtonWritesTheF7ShortcutOnTheDesktop()
+        Dim desktop = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
+        Directory.CreateDirectory(desktop)
+        Dim shortcut = Path.Combine(desktop, "天傲抓屏截图工具.lnk")
+        File.WriteAllText(shortcut, "Stale=an earlier shortcut")
+
+        Using form As New 天傲抓屏截图工具.shezhi, closer As New Timer With {.Interval = 500}
+            AddHandler closer.Tick, Sub()
+                                        For Each open As Form In Application.OpenForms
+                                            If open IsNot form Then open.Close() : Return
+                                        Next
+                                    End Sub
+            form.Show()
+            closer.Start()
+            CType(form.Controls("Button1"), Button).PerformClick()
+        End Using
+
+        Dim values = File.ReadAllLines(shortcut).ToDictionary(Function(l) l.Split("="c)(0), Function(l) l.Substring(l.IndexOf("="c) + 1))
+        Assert.False(values.ContainsKey("Stale"))
+        Assert.Equal(Application.StartupPath & "\天傲抓屏截图工具.exe", values("TargetPath"))
+        Assert.Equal(values("TargetPath") & ",0", values("IconLocation"))
+        Assert.Equal("/?", values("Arguments"))
+        Assert.Equal("F7", values("Hotkey"))
+        Assert.Equal("7", values("WindowStyle"))
     End Sub
 End Class
