@@ -8,15 +8,15 @@ Public Class shezhi
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         Dim objShell
-        Dim ProgramPath
+        Dim objShortcut
         Dim desktop As String
         ' Untyped variables make these late-bound COM calls, so this file must compile with Option
         ' Strict Off.
         objShell = CreateObject("WScript.Shell")
         desktop = objShell.SpecialFolders("desktop")
         ' Save overwrites any existing shortcut of this name on the desktop.
-        ProgramPath = objShell.CreateShortcut(desktop & "\天傲抓屏截图工具.lnk")
-        With ProgramPath
+        objShortcut = objShell.CreateShortcut(desktop & "\天傲抓屏截图工具.lnk")
+        With objShortcut
             .Arguments = "/?"
             .Description = "按F7直接运行，无需双击鼠标"
             .IconLocation = Application.StartupPath & "\天傲抓屏截图工具.exe,0"
